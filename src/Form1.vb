@@ -174,7 +174,7 @@ Public Class Form1
          'Caso seja selecionado a tecla 'f', ele pode fazer com que o figuras apareça na sua posição inicial.
         If e.KeyChar = "f" Then
 
-            If SinalFimPassagem01.Visible <> True Then
+            If SinalFimPassagem01.Visible <> True And SinalFimPassagem02.Visible <> True Then
 
                 EsconderFiguras.EsconderFig()
                 PosicionamentoFiguras.SFP()

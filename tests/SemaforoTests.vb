@@ -89,6 +89,11 @@ Public Class SemaforoTests
             Assert.Empty(Visiveis())
         Next
         Assert.True(Form.FimPassagem.Checked)
+        ' With the second image shown by the timer, 'f' still hides the sign.
+        Tecla("f"c)
+        Disparar(Form.TemporizadorFimPassagem, "OnTick", EventArgs.Empty)
+        Tecla("f"c)
+        Assert.Empty(Visiveis())
     End Sub
 
     <Fact>
