@@ -68,7 +68,7 @@ Public Class Form1
     ''' It swaps the two end-of-passage images only while FimPassagem is checked. If neither image
     ''' is visible, nothing changes.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TemporizadorFimPassagem.Tick
+    Private Sub TemporizadorFimPassagem_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TemporizadorFimPassagem.Tick
 
         'Seleciona o segundo sinal do FimPassagem e estabelece um tempo para que ele apareça
         If FimPassagem.Checked = True Then
